@@ -9,9 +9,11 @@ Public Class Form1
     Public Sub initialiseSpeaker()
         speakRBox.Volume = My.Settings.stngVolume
         speakRBox.Rate = My.Settings.stngSpeed
-        If My.Settings.stngVoice <> "" Then
+        Try
+            ' An empty saved voice (the default) or one no longer installed keeps the current voice.
             speakRBox.SelectVoice(My.Settings.stngVoice)
-        End If
+        Catch ex As ArgumentException
+        End Try
     End Sub
 
     Private Sub btnSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSettings.Click
