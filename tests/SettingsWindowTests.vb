@@ -14,17 +14,11 @@ Public Class SettingsWindowTests
         End Get
     End Property
 
-    Private ReadOnly Property Settings As Form2
-        Get
-            Return Read_Aloud_2.My.MyProject.Forms.Form2
-        End Get
-    End Property
-
     ' Opens the settings window as a user does: the main window, then its Settings button.
     Private Function OpenSettings() As Form2
         Main.Show()
         Main.btnSettings.PerformClick()
-        Return Settings
+        Return Read_Aloud_2.My.MyProject.Forms.Form2
     End Function
 
     Private Function VoiceNames() As String()
@@ -61,7 +55,6 @@ Public Class SettingsWindowTests
         SetSaved(40, -3, VoiceNames()(2))
         Dim window As Form2 = OpenSettings()
         Assert.True(window.Visible)
-        Assert.NotEmpty(VoiceNames())
         Assert.Equal(VoiceNames(), window.lstVoices.Items.Cast(Of String)().ToArray())
         Assert.Equal(VoiceNames()(2), window.lstVoices.SelectedItem)
         Assert.Equal(40, window.trbVolume.Value)
@@ -134,9 +127,7 @@ Public Class SettingsWindowTests
     Public Sub Dispose() Implements IDisposable.Dispose
         Read_Aloud_2.My.MyProject.Forms.Form2 = Nothing
         Read_Aloud_2.My.MyProject.Forms.Form1 = Nothing
-        Read_Aloud_2.My.MySettings.Default.stngVolume = savedVolume
-        Read_Aloud_2.My.MySettings.Default.stngSpeed = savedSpeed
-        Read_Aloud_2.My.MySettings.Default.stngVoice = savedVoice
+        SetSaved(savedVolume, savedSpeed, savedVoice)
     End Sub
 
 End Class
